@@ -49,7 +49,7 @@ Public Class FormLicensing
         Dim objkey As Microsoft.Win32.RegistryKey
 
         ' False opens the key read-only, so no write access to HKLM is needed.
-        objkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\ActiveXperts\Scripting Toolkit", False)
+        objkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\BradeNor\Scripting Toolkit", False)
         If objkey IsNot Nothing Then
             strSerial = objkey.GetValue("RegistrationKey")
             objkey.Close()

@@ -58,7 +58,7 @@ Public Class FormScripting
     ''' </summary>
     Private Sub LoadSample()
         'We will find out the root of the installation from the Windows Registry
-        registryKey = Registry.LocalMachine.OpenSubKey("Software\ActiveXperts\Scripting Toolkit", False)
+        registryKey = Registry.LocalMachine.OpenSubKey("Software\BradeNor\Scripting Toolkit", False)
         'Set scriptfile to VBS location
         textScriptfile.Text = registryKey.GetValue("InstallRoot").ToString
         textScriptfile.Text &= "\Samples\Scripts\Date.vbs"
@@ -145,7 +145,8 @@ Public Class FormScripting
 
     Private Sub buttonEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles buttonEdit.Click
         If File.Exists(textScriptfile.Text) Then
-            Diagnostics.Process.Start("notepad.exe", textScriptfile.Text)
+            ' Quoted, so the path reaches Notepad whole, backslashes and spaces included.
+            Diagnostics.Process.Start("notepad.exe", """" & textScriptfile.Text & """")
         End If
     End Sub
 

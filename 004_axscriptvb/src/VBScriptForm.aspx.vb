@@ -115,7 +115,7 @@ Public Class VBScriptForm
     Private Function GetInstallRoot() As String
         Dim objRegistryKey As RegistryKey
 
-        objRegistryKey = Registry.LocalMachine.OpenSubKey("Software\ActiveXperts\Scripting Toolkit", False)
+        objRegistryKey = Registry.LocalMachine.OpenSubKey("Software\BradeNor\Scripting Toolkit", False)
         If objRegistryKey Is Nothing Then
             Return ""
         End If

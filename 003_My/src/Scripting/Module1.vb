@@ -13,7 +13,7 @@ Module Module1
         VBScriptObject.Clear()
 
         ' Without this key, OpenSubKey returns Nothing and the next line throws.
-        regKey = Registry.LocalMachine.OpenSubKey("Software\ActiveXperts\Scripting Toolkit", False)
+        regKey = Registry.LocalMachine.OpenSubKey("Software\BradeNor\Scripting Toolkit", False)
         VBScriptObject.ScriptFile = regKey.GetValue("InstallRoot").ToString()
 
         VBScriptObject.ScriptFile &= "\Samples\Scripts\Date.vbs"

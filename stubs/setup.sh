@@ -1,0 +1,19 @@
+#!/bin/bash
+# Stand-in install of the scripting component (see README.md): registers stubs/ScriptingToolkit
+# as InstallRoot, with the install date that starts the 30-day evaluation, in Mono's registry,
+# and makes wine's VBScript ready: its prefix made ahead of time and its server kept running.
+# Running it again keeps the first install date.
+set -e
+root="$(cd "$(dirname "$0")/ScriptingToolkit" && pwd)"
+key="/etc/mono/registry/LocalMachine/software/bradenor/scripting toolkit"
+installed="$(sed -n 's|.*name="InstallDate".*>\(.*\)</value>|\1|p' "$key/values.xml" 2>/dev/null | head -n 1)"
+mkdir -p "$key"
+cat > "$key/values.xml" <<XML
+<values>
+<value name="InstallRoot" type="string">$root</value>
+<value name="InstallDate" type="string">${installed:-$(date +%F)}</value>
+</values>
+XML
+export WINEDEBUG=-all WINEDLLOVERRIDES="mscoree,mshtml="
+wineboot -i
+wineserver -p
