@@ -2,8 +2,13 @@
 # Stand-in install of the scripting component (see README.md): registers stubs/ScriptingToolkit
 # as InstallRoot, with the install date that starts the 30-day evaluation, in Mono's registry,
 # and makes wine's VBScript ready: its prefix made ahead of time and its server kept running.
-# Running it again keeps the first install date.
+# Running it again keeps the first install date. First it installs the Debian packages that the
+# programs, their build and their tests need.
 set -e
+apt-get update -qq
+DEBIAN_FRONTEND=noninteractive apt-get install -y -qq mono-runtime libmono-system-windows-forms4.0-cil \
+    libmono-system-web4.0-cil libmono-system-configuration4.0-cil mono-fastcgi-server4 mono-mcs nginx-light \
+    wine xvfb xauth
 root="$(cd "$(dirname "$0")/ScriptingToolkit" && pwd)"
 key="/etc/mono/registry/LocalMachine/software/bradenor/scripting toolkit"
 installed="$(sed -n 's|.*name="InstallDate".*>\(.*\)</value>|\1|p' "$key/values.xml" 2>/dev/null | head -n 1)"
