@@ -20,5 +20,6 @@ cat > "$key/values.xml" <<XML
 </values>
 XML
 export WINEDEBUG=-all WINEDLLOVERRIDES="mscoree,mshtml="
+# A server that is already running makes this one give up (exit 2).
+wineserver -p || true
 wineboot -i
-wineserver -p
