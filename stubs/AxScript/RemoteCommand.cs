@@ -34,7 +34,7 @@ namespace AxScript
 
     public class RemoteCommandClass : Evaluation, RemoteCommand
     {
-        public const int Success = 0, NoHost = 1, NoCommand = 2, HostNotReachable = 3, TimedOut = 4,
+        const int Success = 0, NoHost = 1, NoCommand = 2, HostNotReachable = 3, TimedOut = 4,
             CommandFailed = 5, EvaluationExpired = 6;
         static readonly string[] Descriptions =
         {

@@ -55,7 +55,7 @@ namespace AxScript
 
     public class VBScriptClass : Evaluation, VBScript
     {
-        public const int Success = 0, ScriptFileNotFound = 1, NoFunction = 2, ScriptError = 3, TimedOut = 4,
+        const int Success = 0, ScriptFileNotFound = 1, NoFunction = 2, ScriptError = 3, TimedOut = 4,
             EvaluationExpired = 5;
         static readonly string[] Descriptions =
         {
