@@ -84,9 +84,13 @@ Public Class VBScriptForm
     End Sub
 
     Protected Sub ctlRun_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ctlRun.Click
+        ' Only the install's sample scripts run: the file of that name in its Samples\Scripts folder.
+        ctlScriptFile.Text = GetInstallRoot() & "\Samples\Scripts\" & System.IO.Path.GetFileName(ctlScriptFile.Text)
         objVBScript.ScriptFile = ctlScriptFile.Text
         objVBScript.Function = ctlFunction.Text
-        objVBScript.Timeout = Int32.Parse(ctlTimeout.Text)
+        ' A timeout that is empty or not a number leaves the component's own timeout.
+        Dim nTimeout As Integer
+        If Int32.TryParse(ctlTimeout.Text, nTimeout) Then objVBScript.Timeout = nTimeout
         objVBScript.Parameter1 = ctlParameter1.Text
         objVBScript.Parameter2 = ctlParameter2.Text
         objVBScript.Parameter3 = ctlParameter3.Text

@@ -67,6 +67,15 @@ Public Class PageTests
                     Assert.Equal("Calculated date string: " & Date.Today.AddDays(10).ToString("yyyy-MM-dd"), result("ctlFunctionReturnString"))
 
                     Assert.Equal("2 - No function specified", Run(client, url, page, "")("ctlRunResult"))
+
+                    ' A script outside the install's Samples\Scripts folder is not run.
+                    Dim outside = Path.Combine(Path.GetTempPath(), "PageTests.vbs")
+                    File.WriteAllText(outside, "Function GetDateString(a, b)" & vbCrLf & "    GetDateString = ""outside""" & vbCrLf & "End Function" & vbCrLf)
+                    Dim fields = Inputs(page)
+                    fields("ctlScriptFile") = outside
+                    result = Inputs(Encoding.UTF8.GetString(client.UploadValues(url, fields)))
+                    Assert.Equal("1 - Script file not found", result("ctlRunResult"))
+                    Assert.EndsWith("\Samples\Scripts\PageTests.vbs", result("ctlScriptFile"))
                 End Using
             Finally
                 ' TERM lets the script stop nginx and the FastCGI server too.
