@@ -21,7 +21,9 @@ Public Class FormRemoteCommand
         objRemoteCmd.Password = textPassword.Text
         objRemoteCmd.Command = textCommand.Text
         objRemoteCmd.Logfile = textLogfile.Text
-        objRemoteCmd.CommandTimeout = Integer.Parse(textTimeout.Text)
+        ' A timeout that is empty or not a number leaves the component's own timeout.
+        Dim nTimeout As Integer
+        If Integer.TryParse(textTimeout.Text, nTimeout) Then objRemoteCmd.CommandTimeout = nTimeout
 
         objRemoteCmd.Run()
 

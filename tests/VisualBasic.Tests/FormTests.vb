@@ -132,6 +132,12 @@ Public Class FormTests
                            Assert.Equal("0 (Success)", Find(form, "textResult").Text)
                            Assert.Equal("hello", Find(form, "textStdOut").Text.Trim())
                            Assert.Equal("oops", Find(form, "textStdErr").Text.Trim())
+
+                           ' An empty timeout leaves the component's own, and the dialog can run again.
+                           Find(form, "textTimeout").Text = ""
+                           Press(form, "buttonRun")
+                           Assert.Equal("0 (Success)", Find(form, "textResult").Text)
+                           Assert.True(Find(form, "buttonRun").Enabled)
                        End Using
                    End Sub)
     End Sub
