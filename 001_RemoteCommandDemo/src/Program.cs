@@ -50,7 +50,7 @@ namespace RemoteCommandDemo
         static string Ask(string strTitle, bool bAllowEmpty)
         {
             // strLocal starts empty and is returned as is when empty answers are allowed and
-            // nothing longer was typed.
+            // nothing was typed.
             string strReturn, strLocal = "";
 
             Console.WriteLine(strTitle);
@@ -58,9 +58,8 @@ namespace RemoteCommandDemo
             {
                 Console.Write("  > ");
                 strReturn = Console.ReadLine();
-                // Only answers longer than one character are kept, so a single-character entry
-                // counts as empty and is re-asked when empty is not allowed.
-                if(strReturn.Length > 1)
+                // Any non-empty answer is kept; an empty one is re-asked when empty is not allowed.
+                if(strReturn.Length > 0)
                     strLocal = strReturn;
             }while(strLocal == "" && !bAllowEmpty);  // Don't allow empty
 

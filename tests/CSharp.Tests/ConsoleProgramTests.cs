@@ -31,11 +31,10 @@ namespace CSharp.Tests
         [Fact]
         public void RemoteCommandDemo_RunsTheTypedCommand()
         {
-            // A one-character host counts as empty and is asked again; account and password may stay empty.
-            string output = Run("RemoteCommandDemo.exe", "x\n127.0.0.1\n\n\necho hello; echo oops 1>&2\n\n");
+            // Account and password may stay empty.
+            string output = Run("RemoteCommandDemo.exe", "127.0.0.1\n\n\necho hello; echo oops 1>&2\n\n");
 
             Assert.Contains("Scripting Toolkit Build  : ", output);
-            Assert.Contains("Hostname of remote computer\n  >   > User account", output);
             Assert.Contains("StdOut received: hello\n", output);
             Assert.Contains("StdErr received: oops\n", output);
             Assert.Contains("Executed command, result: 0 (Success)", output);
