@@ -43,7 +43,7 @@ Public Class FormScripting
         textCompletionDesc.Text = "N/A"
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FormScripting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Must exist before Clear(), which calls objVBScript.Clear().
         objVBScript = New AxScript.VBScriptClass
         Clear()
